@@ -1,0 +1,49 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents chk_d4_blu As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_d3_blu As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_d2_blu As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_d1_blu As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_e1_blu As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_h10_blu As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_h9_blu As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_h8_blu As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_h7_blu As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_h6_blu As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_h5_blu As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_h4_blu As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_h3_blu As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_h2_blu As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_h1_blu As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_g10_blu As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_g9_blu As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_g8_blu As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_g7_blu As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_g6_blu As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_g5_blu As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_g4_blu As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_g3_blu As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_g2_blu As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_g1_blu As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_f10_blu As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_f9_blu As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_f8_blu As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_f7_blu As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_f6_blu As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_f5_blu As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_f4_blu As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_f3_blu As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_f2_blu As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_f1_blu As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_e10_blu As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_e9_blu As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_e8_blu As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_e7_blu As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_e6_blu As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_e5_blu As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_e4_blu As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_e3_blu As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_e2_blu As System.Windows.Forms.CheckBox
+    Friend WithEvents chk_p10_blu As System.Windows.Forms.CheckBox
+End Class
