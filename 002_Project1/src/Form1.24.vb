@@ -17,8 +17,6 @@ Partial Friend Class Form1
         End Set
     End Property
 
-    Private code As String
-
     Private Sub read_memory(ByVal address As Integer)
 
         ' Setting bank before sending tells the reader where in data_array this bank's reply goes.

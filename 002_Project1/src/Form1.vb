@@ -618,14 +618,4 @@ Partial Friend Class Form1
     ''' handler sets it to False.
     ''' </summary>
     Dim loopdy As Boolean
-    ''' <summary>
-    ''' Starts at 0, which is not a usable serial speed, so it must be assigned before any port is
-    ''' configured from it. If it is formatted into an MSComm Settings string such as "9600,N,8,1",
-    ''' the number goes first, before the parity, data bits and stop bits.
-    ''' </summary>
-    Dim baud_rate As Integer
-    ''' <summary>
-    ''' Private String, Nothing until assigned. The same Len versus Length rule as instring applies.
-    ''' </summary>
-    Dim code As String
 End Class
