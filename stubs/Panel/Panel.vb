@@ -7,8 +7,6 @@
 '                                                2: blue I-P, 3: yellow A-H, 4: yellow I-P);
 '   anything else                                answers EEEEEEEEEE.
 ' It prints one line for each command and its answer.
-Imports System.IO
-Imports System.Text
 
 Module Panel
     ' lamps(colour, module, channel): colour 0 is blue and 1 yellow, module 0 to 15 is A to P.

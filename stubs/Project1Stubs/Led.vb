@@ -1,9 +1,6 @@
 ' Stand-in for the lamp control NationalInstruments.UI.WindowsForms.Led, part of a commercial
 ' control library that no registry serves. It paints a round lamp: bright when Value is True,
 ' dark when it is False.
-Imports System.ComponentModel
-Imports System.Drawing
-Imports System.Windows.Forms
 
 Namespace NationalInstruments.UI
     Public Enum LedStyle

@@ -2,8 +2,6 @@
 ' file named COMn in the working folder (a line made by socat, see the README), used through
 ' libc's open, read, write and close. A pseudo-terminal has no DTR or RTS line, so Dtr and Rts
 ' only keep their values.
-Imports System.IO
-Imports System.Runtime.InteropServices
 
 Public Class Rs232
     Public Enum DataParity
