@@ -23,10 +23,13 @@ Partial Friend Class Form1
         bank = address
         i_read = 0
         instring = ""
+        ' A bank that gets no answer holds nothing from an earlier reply.
+        Array.Clear(data_array, (address - 1) * 10, 10)
         'Send Command and read back Data
         Call Send_Comm_Port("V" & Chr(address + Asc("0")) & "000V" & code)
         Call delay_100ms()
         instring = ""
+        i_read = 0
         Call Send_Comm_Port("V" & Chr(address + Asc("0")) & "000V" & code)
 
     End Sub
@@ -36,6 +39,8 @@ Partial Friend Class Form1
         instring = ""
         i_read = 0
         bank = 0
+        ' With no answer the check below finds empty slots, not an earlier reply.
+        Array.Clear(data_array, 0, 10)
         ' The caller passes a 1-based channel and the device takes it 0-based, so channel 3 is
         ' sent as "2".
         channel = channel - 1
@@ -44,20 +49,24 @@ Partial Friend Class Form1
             If on_or_off = "on" Then
                 Call Send_Comm_Port("S" & modulex & CStr(channel) & "B1S" & code)
                 Call delay_100ms()
+                i_read = 0
                 Call Send_Comm_Port("S" & modulex & CStr(channel) & "B1S" & code)
             Else
                 Call Send_Comm_Port("S" & modulex & CStr(channel) & "B0S" & code)
                 Call delay_100ms()
+                i_read = 0
                 Call Send_Comm_Port("S" & modulex & CStr(channel) & "B0S" & code)
             End If
         Else
             If on_or_off = "on" Then
                 Call Send_Comm_Port("S" & modulex & CStr(channel) & "Y1S" & code)
                 Call delay_100ms()
+                i_read = 0
                 Call Send_Comm_Port("S" & modulex & CStr(channel) & "Y1S" & code)
             Else
                 Call Send_Comm_Port("S" & modulex & CStr(channel) & "Y0S" & code)
                 Call delay_100ms()
+                i_read = 0
                 Call Send_Comm_Port("S" & modulex & CStr(channel) & "Y0S" & code)
             End If
         End If

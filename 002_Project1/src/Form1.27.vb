@@ -40,6 +40,7 @@ Partial Friend Class Form1
 
         Catch ex As Exception
 
+            m_CommPort.Close()
             ' Every failure, from opening the port to writing, ends here with the same message.
             ' Nothing is returned or rethrown, so the callers cannot tell that the send failed.
             MessageBox.Show("Unable to communicate with module")

@@ -10,6 +10,11 @@ Public Class Form1Tests
         Return form.Controls.OfType(Of Led)().Where(Function(lamp) lamp.Value).Select(Function(lamp) lamp.Name).OrderBy(Function(name) name).ToArray()
     End Function
 
+    ''' <summary>Form1's data_array, where the panel's answers are stored.</summary>
+    Private Shared Function Stored(ByVal form As Form1) As Short()
+        Return CType(GetType(Form1).GetField("data_array", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(form), Short())
+    End Function
+
     <Fact>
     Public Sub Start_OpensTheWindowWithAllLampsOff()
         Using form As New Form1()
@@ -31,6 +36,8 @@ Public Class Form1Tests
             form.chk_c5_yel.Checked = False
             Assert.Equal("WRITE SUCCESSFUL", form.status.Text)
             Assert.Equal({"SC4Y1S0000 -> OKOKOKOKOK", "SC4Y1S0000 -> OKOKOKOKOK", "SC4Y0S0000 -> OKOKOKOKOK", "SC4Y0S0000 -> OKOKOKOKOK"}, line.Printed)
+            ' Both answers to a write go to slots 0-9; the read banks' slots past them stay as they were.
+            Assert.All(Stored(form).Skip(10), Sub(slot) Assert.Equal(0S, slot))
         End Using
     End Sub
 
@@ -42,6 +49,8 @@ Public Class Form1Tests
             Next
             form.read_panel_once.PerformClick()
             Assert.Equal({"led_a10_yel", "led_c5_blu", "led_k2_blu", "led_p1_yel"}, LitLamps(form))
+            ' Each bank's second answer goes to that bank's own slots, so nothing lands past bank 4.
+            Assert.Equal(0S, Stored(form)(40))
         End Using
     End Sub
 
@@ -89,15 +98,23 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub SendString_SendsTheTextAsTyped()
-        Using line As New PanelLine(True), form = Shown()
+        Using line As New PanelLine(True), form = Shown(), dismisser As New Timer With {.Interval = 100}
             form.Manual_Input.Text = "SC4Y1S0000"
             form.Send_String.PerformClick()
             Assert.Equal({"SC4Y1S0000 -> OKOKOKOKOK"}, line.Printed)
+            ' A line that takes no byte: the send fails after the port opened, and the port is closed again.
+            File.Delete("COM1")
+            Process.Start(New ProcessStartInfo("ln", "-s /dev/full COM1") With {.UseShellExecute = False}).WaitForExit()
+            AddHandler dismisser.Tick, Sub() Application.OpenForms.Cast(Of Form)().Where(Function(open) open IsNot form).ToList().ForEach(Sub(box) box.Close())
+            dismisser.Start()
+            form.Send_String.PerformClick()
+            Dim held = Process.Start(New ProcessStartInfo("ls", "-l /proc/" & Process.GetCurrentProcess().Id & "/fd") With {.UseShellExecute = False, .RedirectStandardOutput = True}).StandardOutput.ReadToEnd()
+            Assert.DoesNotContain("/dev/full", held)
         End Using
     End Sub
 
     <Fact>
-    Public Sub WriteData_ShowsThePanelsAnswer()
+    Public Sub Answers_OnlyTheAnswerThatCameIsShown()
         Using line As New PanelLine(False), form = Shown(), panel As New FileStream("PANEL", FileMode.Open, FileAccess.ReadWrite, FileShare.ReadWrite, 1)
             Dim answer As Byte() = Nothing
             Dim answering As New Threading.Thread(Sub()
@@ -110,11 +127,15 @@ Public Class Form1Tests
                                                       End Try
                                                   End Sub) With {.IsBackground = True}
             answering.Start()
-            For Each expected In {("EEEEEEEEEE", "WRITE ERROR"), ("BEBEBEBEBE", "BLUE LOOP NOT ENABLED"), ("YEYEYEYEYE", "YELLOW LOOP NOT ENABLED"), ("OKOK", "COMMUNICATION ERROR")}
+            For Each expected In {("EEEEEEEEEE", "WRITE ERROR"), ("BEBEBEBEBE", "BLUE LOOP NOT ENABLED"), ("YEYEYEYEYE", "YELLOW LOOP NOT ENABLED"), ("OKOK", "COMMUNICATION ERROR"), ("OKOKOKOKOK", "WRITE SUCCESSFUL"), ("", "COMMUNICATION ERROR"), ("OKOKOKOKOK", "WRITE SUCCESSFUL")}
                 answer = Text.Encoding.ASCII.GetBytes(expected.Item1)
                 form.chk_d2_blu.Checked = Not form.chk_d2_blu.Checked
                 Assert.Equal(expected.Item2, form.status.Text)
             Next
+            ' A read that gets no answer lights no lamp from the write's stored answer.
+            answer = {}
+            form.read_panel_once.PerformClick()
+            Assert.Empty(LitLamps(form))
         End Using
     End Sub
 End Class
