@@ -5,9 +5,9 @@
 # Where there is no display, run it inside `xvfb-run -a`.
 set -euo pipefail
 root=$(cd "$(dirname "$0")/.." && pwd)
-dotnet build "$root/002_Project1/src/Project1.vbproj" -nologo -v q -clp:ErrorsOnly
+dotnet build "$root/Project1/Project1.vbproj" -nologo -v q -clp:ErrorsOnly
 dotnet build "$root/stubs/Panel/Panel.vbproj" -nologo -v q -clp:ErrorsOnly
-cd "$root/002_Project1/src/bin/Debug/net48"
+cd "$root/Project1/bin/Debug/net48"
 socat pty,link=COM1,raw,echo=0 pty,link=PANEL,raw,echo=0 &
 socat_pid=$!
 trap 'kill $socat_pid 2>/dev/null' EXIT
