@@ -4,8 +4,8 @@ Partial Friend Class Form1
 #Region " Windows Form Designer generated code "
 
     ''' <summary>
-    ''' The two buttons are Public, unlike the Friend controls, so code outside this assembly can
-    ''' reach them.
+    ''' The two buttons are Public, unlike the Friend controls, but Form1 itself is Friend, so code
+    ''' outside this assembly can't reach them.
     ''' </summary>
     Public WithEvents Clear_Checkboxes As System.Windows.Forms.Button
     Public WithEvents Send_String As System.Windows.Forms.Button

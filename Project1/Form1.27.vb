@@ -129,7 +129,7 @@ Partial Friend Class Form1
 
             ' Reset before each run. Otherwise a stop left over from the previous run would end
             ' this run before its first read.
-            loopdy = False
+            stop_reading = False
 
             ' The caption must change before the loop starts. The next click decides its branch
             ' from this text while the loop is still running.
@@ -138,7 +138,7 @@ Partial Friend Class Form1
             ' Nothing in this loop hands control back to the window. A second click can only reach
             ' this handler if something called inside the loop processes window messages, such as
             ' the DoEvents in Send_Comm_Port.
-            Do Until loopdy
+            Do Until stop_reading
 
                 read_data()
                 separate_bits()
@@ -151,7 +151,7 @@ Partial Friend Class Form1
             ' This branch runs as a second, nested call of this handler while the first is still
             ' inside its loop. It only sets the flag; the loop in the outer call sees it at its
             ' next check and ends.
-            loopdy = True
+            stop_reading = True
 
             read_panel_continuous.Text = "Read PMC Continuous"
 

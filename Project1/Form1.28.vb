@@ -12,8 +12,8 @@ Partial Friend Class Form1
     ''' state until a checkbox is changed.
     ''' </summary>
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' loopdy is set to False on every load, before any indicator is changed.
-        loopdy = False
+        ' stop_reading is set to False on every load, before any indicator is changed.
+        stop_reading = False
         ' Blue indicators are named led_<row><position>_blu. The row is a lower-case letter a to p
         ' and the position is 1 to 10, with no leading zero (a10, not a01).
         led_a1_blu.Value = False

@@ -614,8 +614,8 @@ Partial Friend Class Form1
     ''' </summary>
     Dim i_read As Integer
     ''' <summary>
-    ''' False at start and kept across calls. A loop or repeat controlled by it continues until some
-    ''' handler sets it to False.
+    ''' False at start and kept across calls. The continuous read loops until a second click of its
+    ''' button sets it to True.
     ''' </summary>
-    Dim loopdy As Boolean
+    Dim stop_reading As Boolean
 End Class
